@@ -35,7 +35,11 @@ Public Class DeviceServer
 
     ' The connected board with that address, or Nothing when none has it or several share it.
     Public Function GetDevice(adresse As Integer) As Device
-        Dim found = current.Where(Function(d) d.Adresse = adresse).ToList()
+        Return OnlyOne(current, adresse)
+    End Function
+
+    Private Shared Function OnlyOne(devices As List(Of Device), adresse As Integer) As Device
+        Dim found = devices.Where(Function(d) d.Adresse = adresse).ToList()
         Return If(found.Count = 1, found(0), Nothing)
     End Function
 
@@ -60,7 +64,7 @@ Public Class DeviceServer
             Await ReportAsync(plugged, unplugged, devices)
             If ReadAllDevicesContinuously Then
                 ' A board whose address another board shares is not read.
-                For Each device In devices.Where(Function(d) devices.Where(Function(o) o.Adresse = d.Adresse).Count() = 1)
+                For Each device In devices.Where(Function(d) OnlyOne(devices, d.Adresse) IsNot Nothing)
                     Dim data = Read(device)
                     If data IsNot Nothing AndAlso Not token.IsCancellationRequested Then Await ReadCallback(device, data)
                 Next
