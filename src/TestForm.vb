@@ -71,13 +71,15 @@ Public Class TestForm
 
                       End If
 
-                      ' With no device connected, the label keeps whatever text it had last.
+                      ' With no device connected, no address is shared, so the warning is cleared.
                       If currentConnectedDevices.Count > 0 Then
                           If duplicateDeviceAdresses.Count > 0 Then
                               warningLabel.Text = "Duplicated Addressen: " & String.Join(", ", duplicateDeviceAdresses) & " - Wrinting and Reading is only possible for unique addresses"
                           Else
                               warningLabel.Text = ""
                           End If
+                      Else
+                          warningLabel.Text = ""
                       End If
                   End Sub)
         Return Task.FromResult(0)
@@ -189,12 +191,12 @@ Public Class TestForm
     Private Sub Checkbox1_Click(sender As Object, e As EventArgs) Handles Checkbox1.Click, CheckBox2.Click, CheckBox3.Click, CheckBox4.Click, CheckBox5.Click, CheckBox6.Click, CheckBox7.Click, CheckBox8.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            ' Tag holds the relay's bit weight within its group of eight (1, 2, 4 … 128). Adding
-            ' or subtracting it is only correct while SendeByte1 matches the checkboxes. Example:
+            ' Tag holds the relay's bit weight within its group of eight (1, 2, 4 … 128). Setting
+            ' or clearing that bit leaves the other relays of SendeByte1 as they are. Example:
             ' relays 1 and 3 on give 1 + 4 = 5, and ticking relay 2 makes it 7.
-            SendeByte1 += CInt(cb.Tag)
+            SendeByte1 = SendeByte1 Or CByte(cb.Tag)
         Else
-            SendeByte1 -= CInt(cb.Tag)
+            SendeByte1 = SendeByte1 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
@@ -202,18 +204,18 @@ Public Class TestForm
     Private Sub Checkbox9_Click(sender As Object, e As EventArgs) Handles CheckBox9.Click, CheckBox10.Click, CheckBox11.Click, CheckBox12.Click, CheckBox13.Click, CheckBox14.Click, CheckBox15.Click, CheckBox16.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte2 += CInt(cb.Tag)
+            SendeByte2 = SendeByte2 Or CByte(cb.Tag)
         Else
-            SendeByte2 -= CInt(cb.Tag)
+            SendeByte2 = SendeByte2 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
     Private Sub Checkbox17_Click(sender As Object, e As EventArgs) Handles CheckBox17.Click, CheckBox18.Click, CheckBox19.Click, CheckBox20.Click, CheckBox21.Click, CheckBox22.Click, CheckBox23.Click, CheckBox24.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte3 += CInt(cb.Tag)
+            SendeByte3 = SendeByte3 Or CByte(cb.Tag)
         Else
-            SendeByte3 -= CInt(cb.Tag)
+            SendeByte3 = SendeByte3 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
@@ -221,9 +223,9 @@ Public Class TestForm
     Private Sub Checkbox25_Click(sender As Object, e As EventArgs) Handles CheckBox25.Click, CheckBox26.Click, CheckBox27.Click, CheckBox28.Click, CheckBox29.Click, CheckBox30.Click, CheckBox31.Click, CheckBox32.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte4 += CInt(cb.Tag)
+            SendeByte4 = SendeByte4 Or CByte(cb.Tag)
         Else
-            SendeByte4 -= CInt(cb.Tag)
+            SendeByte4 = SendeByte4 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
@@ -234,9 +236,9 @@ Public Class TestForm
     Private Sub CheckBox40_Click(sender As Object, e As EventArgs) Handles CheckBox40.Click, CheckBox39.Click, CheckBox38.Click, CheckBox37.Click, CheckBox36.Click, CheckBox35.Click, CheckBox34.Click, CheckBox33.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte5 += CInt(cb.Tag)
+            SendeByte5 = SendeByte5 Or CByte(cb.Tag)
         Else
-            SendeByte5 -= CInt(cb.Tag)
+            SendeByte5 = SendeByte5 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
@@ -247,9 +249,9 @@ Public Class TestForm
     Private Sub CheckBox48_Click(sender As Object, e As EventArgs) Handles CheckBox48.Click, CheckBox47.Click, CheckBox46.Click, CheckBox45.Click, CheckBox44.Click, CheckBox43.Click, CheckBox42.Click, CheckBox41.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte6 += CInt(cb.Tag)
+            SendeByte6 = SendeByte6 Or CByte(cb.Tag)
         Else
-            SendeByte6 -= CInt(cb.Tag)
+            SendeByte6 = SendeByte6 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
@@ -260,9 +262,9 @@ Public Class TestForm
     Private Sub CheckBox50_Click(sender As Object, e As EventArgs) Handles CheckBox49.Click, CheckBox50.Click, CheckBox51.Click, CheckBox52.Click, CheckBox53.Click, CheckBox54.Click, CheckBox55.Click, CheckBox56.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte7 += CInt(cb.Tag)
+            SendeByte7 = SendeByte7 Or CByte(cb.Tag)
         Else
-            SendeByte7 -= CInt(cb.Tag)
+            SendeByte7 = SendeByte7 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub
@@ -273,9 +275,9 @@ Public Class TestForm
     Private Sub CheckBox62_Click(sender As Object, e As EventArgs) Handles CheckBox57.Click, CheckBox58.Click, CheckBox59.Click, CheckBox60.Click, CheckBox61.Click, CheckBox62.Click, CheckBox63.Click, CheckBox64.Click
         Dim cb = CType(sender, CheckBox)
         If cb.CheckState = CheckState.Checked Then
-            SendeByte8 += CInt(cb.Tag)
+            SendeByte8 = SendeByte8 Or CByte(cb.Tag)
         Else
-            SendeByte8 -= CInt(cb.Tag)
+            SendeByte8 = SendeByte8 And Not CByte(cb.Tag)
         End If
         SchaltZustandSenden()
     End Sub

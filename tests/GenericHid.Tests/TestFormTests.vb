@@ -23,7 +23,7 @@ Public Class TestFormTests
     End Sub
 
     <Fact>
-    Public Sub SharedAddressIsWarnedUntilOneBoardIsUnplugged()
+    Public Sub SharedAddressIsWarnedOnlyWhileTwoBoardsHaveIt()
         Plug("a", 3, 0, 0, 0, 0, 0, 0, 0, 0)
         Plug("b", 3, 0, 0, 0, 0, 0, 0, 0, 0)
         Run(Sub(form)
@@ -31,6 +31,12 @@ Public Class TestFormTests
                 WaitFor(Function() form.warningLabel.Text.StartsWith("Duplicated Addressen: 3 "))
                 File.Delete(Path.Combine(boards, "b"))
                 WaitFor(Function() form.warningLabel.Text = "" AndAlso Addresses(form) = "3")
+                Plug("b", 3, 0, 0, 0, 0, 0, 0, 0, 0)
+                WaitFor(Function() form.warningLabel.Text.StartsWith("Duplicated Addressen: 3 "))
+                ' Both boards are unplugged at once: the folder is moved away, and then back.
+                Directory.Move(boards, boards & "-unplugged")
+                WaitFor(Function() form.warningLabel.Text = "" AndAlso Addresses(form) = "")
+                Directory.Move(boards & "-unplugged", boards)
             End Sub)
     End Sub
 
@@ -79,6 +85,9 @@ Public Class TestFormTests
                 form.Button1.PerformClick()
                 WaitFor(Function() Addresses(form) = "1")
                 ClickRelay(form, 2)
+                Assert.StartsWith("error or no device found by adresse/", form.WriteOutput.Text)
+                form.Button3.PerformClick()
+                ClickRelay(form, 1)
                 Assert.StartsWith("error or no device found by adresse/", form.WriteOutput.Text)
                 Assert.Equal("5,0,0,0,0,0,0,128", Output("a"))
 
