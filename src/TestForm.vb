@@ -124,10 +124,10 @@ Public Class TestForm
     Private Function ReadCallback(device As Device, readData As ReadData) As Task
         Debug.WriteLine("ReadData from device: " & device.Adresse)
         Me.Invoke(Sub()
-                      Dim selectedAdresse = Me.ComboBox1.SelectedIndex
+                      Dim selectedIndex = Me.ComboBox1.SelectedIndex
                       Dim selectedValue = Me.ComboBox1.Text
 
-                      If selectedAdresse > -1 AndAlso Not String.IsNullOrEmpty(selectedValue) Then
+                      If selectedIndex > -1 AndAlso Not String.IsNullOrEmpty(selectedValue) Then
                           Dim selectedAdresseInt = Convert.ToInt32(selectedValue)
                           Debug.WriteLine("selected2: " & selectedAdresseInt)
                           ' Reads arrive from every connected device; only the one at the selected
