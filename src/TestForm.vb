@@ -72,12 +72,8 @@ Public Class TestForm
                       End If
 
                       ' With no device connected, no address is shared, so the warning is cleared.
-                      If currentConnectedDevices.Count > 0 Then
-                          If duplicateDeviceAdresses.Count > 0 Then
-                              warningLabel.Text = "Duplicated Addressen: " & String.Join(", ", duplicateDeviceAdresses) & " - Wrinting and Reading is only possible for unique addresses"
-                          Else
-                              warningLabel.Text = ""
-                          End If
+                      If duplicateDeviceAdresses.Count > 0 Then
+                          warningLabel.Text = "Duplicated Addressen: " & String.Join(", ", duplicateDeviceAdresses) & " - Wrinting and Reading is only possible for unique addresses"
                       Else
                           warningLabel.Text = ""
                       End If
